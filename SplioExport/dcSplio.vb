@@ -1,0 +1,45 @@
+''' <summary>
+''' LINQ to SQL context of the host's database: the tables the module reads.
+''' </summary>
+<Database(Name:="Syvoza")>
+Partial Public Class dcSplioDataContext
+    Inherits DataContext
+
+    Private Shared ReadOnly mappingSource As MappingSource = New AttributeMappingSource()
+
+    Public Sub New(ByVal connection As String)
+        MyBase.New(connection, mappingSource)
+    End Sub
+
+    Public ReadOnly Property Critere() As Table(Of Critere)
+        Get
+            Return Me.GetTable(Of Critere)()
+        End Get
+    End Property
+
+    Public ReadOnly Property FournMag() As Table(Of FournMag)
+        Get
+            Return Me.GetTable(Of FournMag)()
+        End Get
+    End Property
+End Class
+
+''' <summary>A product criterion.</summary>
+<Table(Name:="Critere")>
+Partial Public Class Critere
+    <Column(DbType:="Int NOT NULL", IsPrimaryKey:=True)>
+    Public Property id As Integer
+    <Column(DbType:="NVarChar(100)")>
+    Public Property nom As String
+End Class
+
+''' <summary>A supplier or store; type 2 is a store.</summary>
+<Table(Name:="FournMag")>
+Partial Public Class FournMag
+    <Column(DbType:="Int NOT NULL", IsPrimaryKey:=True)>
+    Public Property id As Integer
+    <Column(DbType:="NVarChar(100)")>
+    Public Property raison_sociale As String
+    <Column(DbType:="Int NOT NULL")>
+    Public Property [type] As Integer
+End Class
