@@ -3,19 +3,11 @@
 ''' </summary>
 Public Class PrestaShopFTP
     ''' <summary>
-    ''' Logs in and lists the download directory. False, with the message in errMsg, when the server
-    ''' does not answer so.
+    ''' Logs in and lists the download directory. False, with the server's or the error's message in
+    ''' errMsg, when it did not go.
     ''' </summary>
     Public Shared Function Connect(ByRef errMsg As String) As Boolean
-        Dim request = SplioFTP.FtpRequest(gConfig.PrestaShopFTPServer, gConfig.PrestaShopFTPPort, gConfig.PrestaShopFTPDownloadDirectory, "",
-                                          gConfig.PrestaShopFTPUser, gConfig.PrestaShopFTPPassword)
-        request.Method = WebRequestMethods.Ftp.ListDirectory
-        Try
-            request.GetResponse().Close()
-            Return True
-        Catch ex As Exception
-            errMsg = ex.Message
-            Return False
-        End Try
+        Return SplioFTP.Send(gConfig.PrestaShopFTPServer, gConfig.PrestaShopFTPPort, gConfig.PrestaShopFTPUser, gConfig.PrestaShopFTPPassword,
+                             gConfig.PrestaShopFTPDownloadDirectory, WebRequestMethods.Ftp.ListDirectory, errMsg)
     End Function
 End Class

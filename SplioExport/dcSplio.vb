@@ -27,19 +27,19 @@ End Class
 ''' <summary>A product criterion.</summary>
 <Table(Name:="Critere")>
 Partial Public Class Critere
-    <Column(DbType:="Int NOT NULL", IsPrimaryKey:=True)>
+    <Column(IsPrimaryKey:=True)>
     Public Property id As Integer
-    <Column(DbType:="NVarChar(100)")>
+    <Column>
     Public Property nom As String
 End Class
 
 ''' <summary>A supplier or store; type 2 is a store.</summary>
 <Table(Name:="FournMag")>
 Partial Public Class FournMag
-    <Column(DbType:="Int NOT NULL", IsPrimaryKey:=True)>
+    <Column(IsPrimaryKey:=True)>
     Public Property id As Integer
-    <Column(DbType:="NVarChar(100)")>
+    <Column>
     Public Property raison_sociale As String
-    <Column(DbType:="Int NOT NULL")>
+    <Column>
     Public Property [type] As Integer
 End Class

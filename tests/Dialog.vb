@@ -1,5 +1,3 @@
-Imports Mono.Data.Sqlite
-
 ' def holds globals, so the tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 

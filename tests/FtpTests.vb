@@ -1,6 +1,3 @@
-Imports System.Net
-Imports System.Net.Sockets
-
 ''' <summary>
 ''' Debian's FTP server (python3-pyftpdlib) on a free loopback port, in a folder of its own, standing in
 ''' for Splio's and the shop's FTP servers.

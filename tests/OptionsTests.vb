@@ -1,6 +1,8 @@
-Imports Syvoza.slTools
-
 Public Class OptionsTests
+    ''' <summary>
+    ''' A stored configuration: two of the criteria and one the database no longer has, the stores,
+    ''' some FTP fields and header texts.
+    ''' </summary>
     Private Shared Sub Stored(ByVal c As Configuration)
         c.idCriteres = "3;1;99"
         c.DaysToGenerate = 15
