@@ -1,7 +1,6 @@
 ''' <summary>
 ''' LINQ to SQL context of the host's database: the tables the module reads.
 ''' </summary>
-<Database(Name:="Syvoza")>
 Partial Public Class dcSplioDataContext
     Inherits DataContext
 
@@ -33,7 +32,7 @@ Partial Public Class Critere
     Public Property nom As String
 End Class
 
-''' <summary>A supplier or store; type 2 is a store.</summary>
+''' <summary>A supplier or store (the dialog lists those of type 2).</summary>
 <Table(Name:="FournMag")>
 Partial Public Class FournMag
     <Column(IsPrimaryKey:=True)>
