@@ -144,6 +144,11 @@ Public Class frmOptions
     ''' </summary>
     Private Sub btSplioFTPTest_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btSplioFTPTest.Click
         Dim errMsg = ""
+        If Not cTools.IsInteger(txtSplioFTPPort.Text) Then
+            SyvozaMessage.Show("Le numéro de port saisi est invalide",
+                               "Erreur de saisie")
+            Exit Sub
+        End If
         def.gConfig.SplioFTPServer = txtSplioFTPServer.Text
         def.gConfig.SplioFTPPort = CInt(txtSplioFTPPort.Text)
         def.gConfig.SplioFTPUser = txtSplioFTPUser.Text
@@ -167,6 +172,11 @@ Public Class frmOptions
     ''' </summary>
     Private Sub btPrestaShopFTPTest_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btPrestaShopFTPTest.Click
         Dim errMsg = ""
+        If Not cTools.IsInteger(txtPrestaShopFTPPort.Text) Then
+            SyvozaMessage.Show("Le numéro de port saisi est invalide",
+                               "Erreur de saisie")
+            Exit Sub
+        End If
         def.gConfig.PrestaShopFTPServer = txtPrestaShopFTPServer.Text
         def.gConfig.PrestaShopFTPPort = CInt(txtPrestaShopFTPPort.Text)
         def.gConfig.PrestaShopFTPUser = txtPrestaShopFTPUser.Text

@@ -62,6 +62,9 @@ Public Class FtpTests
 
             frm.txtSplioFTPPass.Text = "wrong"
             Assert.Matches("^\[FTP\] Erreur d'envoi de fichier: .*530 Authentication failed", Dialog.Click(frm.btSplioFTPTest))
+
+            frm.txtSplioFTPPort.Text = ""
+            Assert.Equal("[Erreur de saisie] Le numéro de port saisi est invalide", Dialog.Click(frm.btSplioFTPTest).Trim)
         End Using
     End Sub
 
@@ -74,6 +77,9 @@ Public Class FtpTests
 
             frm.txtPrestaShopFTPPass.Text = "wrong"
             Assert.Matches("^\[FTP\] Erreur de connexion: .*530 Authentication failed", Dialog.Click(frm.btPrestaShopFTPTest))
+
+            frm.txtPrestaShopFTPPort.Text = "2x"
+            Assert.Equal("[Erreur de saisie] Le numéro de port saisi est invalide", Dialog.Click(frm.btPrestaShopFTPTest).Trim)
         End Using
     End Sub
 End Class
